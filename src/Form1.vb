@@ -19,7 +19,7 @@ Public Class Form1
             MessageBox.Show("The Font size is max 7 and min 1.")
         End If
         If NumericUpDown1.Text <= 0 Or NumericUpDown1.Text > 7 Then
-            NumericUpDown2.Text = CType(2, String)
+            NumericUpDown1.Text = CType(2, String)
         End If
         If NumericUpDown2.Text <= 0 Then
             MessageBox.Show("The Font size is min 1 and max 7.")

@@ -69,13 +69,26 @@ Public Class Form1Tests
     Public Sub GenerateRulesForColoursCommentsAndTheEmptyForm()
         With Forms.Form1
             .ComboBox1.Text = "Default" : .ComboBox2.Text = "Default" : .CheckBox2.Checked = False
+            Dim comment As String = CrLf.CrLf & CrLf.CrLf & CrLf.CrLf
+            ' A title size out of 1 to 7 warns (the timer closes the message box) and goes back to 2;
+            ' the comment size stays.
+            .TextBox1.Text = "T" : .NumericUpDown1.Value = 9 : .RichTextBox4.Text = "c" : .NumericUpDown2.Value = 3
+            Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each open As Form In Application.OpenForms
+                                           If open.Modal Then timer.Stop() : open.Close() : Exit For
+                                       Next
+                                   End Sub
+            timer.Start()
+            Assert.Equal("[SIZE=2][B]T[/SIZE][/B]" & comment & "[SIZE=3]c[/SIZE]", Generate())
+            timer.Dispose()
+            .TextBox1.Clear() : .RichTextBox4.Clear()
             Assert.Equal(EmptyMessage, Generate())
             Assert.False(Forms.Form2.Label1.Visible)
             .TextBox1.Text = "T" : .NumericUpDown1.Value = 4
             Assert.Equal("[SIZE=4][B]T[/SIZE][/B]", Generate())
             Assert.True(Forms.Form2.Label1.Visible)
             .TextBox1.Clear() : .RichTextBox4.Text = "c" : .NumericUpDown2.Value = 2
-            Dim comment As String = CrLf.CrLf & CrLf.CrLf & CrLf.CrLf
             Assert.Equal(comment & "[SIZE=2]c[/SIZE]", Generate())
             .CheckBox3.Checked = True
             Assert.Equal(comment & "[SIZE=2][B]c[/SIZE][/B]", Generate())
