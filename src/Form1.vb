@@ -19,7 +19,7 @@ Public Class Form1
             MessageBox.Show("The Font size is max 7 and min 1.")
         End If
         If NumericUpDown1.Text <= 0 Or NumericUpDown1.Text > 7 Then
-            NumericUpDown1.Text = CType(2, String)
+            NumericUpDown1.Text = "2"
         End If
         If NumericUpDown2.Text <= 0 Then
             MessageBox.Show("The Font size is min 1 and max 7.")
@@ -47,129 +47,128 @@ Public Class Form1
         ' This is the only step that assigns Text instead of appending, so it must stay first.
         ' With an empty title nothing is written, and the next section starts with its leading
         ' line breaks.
-        If CType(TextBox1.Text = "", Boolean) = False And ComboBox1.Text = "Default" Then
+        If TextBox1.Text <> "" And ComboBox1.Text = "Default" Then
             Form2.RichTextBox2.Text = "[SIZE=" & NumericUpDown1.Text & "][B]" & TextBox1.Text + "[/SIZE][/B]"
-        ElseIf CType(TextBox1.Text = "", Boolean) = False Then
+        ElseIf TextBox1.Text <> "" Then
             ' For title "My Post", size 5 and colour Red this gives "[COLOR=Red][SIZE=5][B]My
             ' Post[/SIZE][/B][/COLOR]".
             Form2.RichTextBox2.Text = "[COLOR=" & ComboBox1.Text & "][SIZE=" & NumericUpDown1.Text & "][B]" & TextBox1.Text + "[/SIZE][/B][/COLOR]"
         End If
-        If CheckBox2.Checked = CType(True, Boolean) And CType(TextBox2.Text = "", Boolean) = False Then
+        If CheckBox2.Checked = True And TextBox2.Text <> "" Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]" & TextBox2.Text & "[/IMG]")
-        ElseIf CheckBox2.Checked = CType(True, Boolean) And TextBox2.Text = "" Then
+        ElseIf CheckBox2.Checked = True And TextBox2.Text = "" Then
             MessageBox.Show("You have choosen to use a Cover, please provide the URL to image.")
         End If
         ' Form4's RadioButton1 to 4 pick the icon set, and each set has its own header image per
         ' section. If none is checked, the information, screenshot header, download links and
         ' password sections are all left out.
-        If CType(RichTextBox1.Text = "", Boolean) = False And CheckBox1.Checked = CType(True, Boolean) And Form4.RadioButton1.Checked = CType(True, Boolean) Then
+        If RichTextBox1.Text <> "" And CheckBox1.Checked = True And Form4.RadioButton1.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i29.tinypic.com/x3imgi.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox1.Text & "[/CODE]")
-        ElseIf CType(RichTextBox1.Text = "", Boolean) = False And Form4.RadioButton1.Checked = CType(True, Boolean) Then
+        ElseIf RichTextBox1.Text <> "" And Form4.RadioButton1.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i29.tinypic.com/x3imgi.png[/IMG]" & ControlChars.CrLf & RichTextBox1.Text & ControlChars.CrLf)
         End If
-        If CType(RichTextBox1.Text = "", Boolean) = False And CheckBox1.Checked = CType(True, Boolean) And Form4.RadioButton2.Checked = CType(True, Boolean) Then
+        If RichTextBox1.Text <> "" And CheckBox1.Checked = True And Form4.RadioButton2.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i29.tinypic.com/95qwl0.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox1.Text & "[/CODE]")
-        ElseIf CType(RichTextBox1.Text = "", Boolean) = False And Form4.RadioButton2.Checked = CType(True, Boolean) Then
+        ElseIf RichTextBox1.Text <> "" And Form4.RadioButton2.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i29.tinypic.com/95qwl0.png[/IMG]" & ControlChars.CrLf & RichTextBox1.Text & ControlChars.CrLf)
         End If
-        If CType(RichTextBox1.Text = "", Boolean) = False And CheckBox1.Checked = CType(True, Boolean) And Form4.RadioButton3.Checked = CType(True, Boolean) Then
+        If RichTextBox1.Text <> "" And CheckBox1.Checked = True And Form4.RadioButton3.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i47.tinypic.com/rbjt5g.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox1.Text & "[/CODE]")
-        ElseIf CType(RichTextBox1.Text = "", Boolean) = False And Form4.RadioButton3.Checked = CType(True, Boolean) Then
+        ElseIf RichTextBox1.Text <> "" And Form4.RadioButton3.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i47.tinypic.com/rbjt5g.png[/IMG]" & ControlChars.CrLf & RichTextBox1.Text & ControlChars.CrLf)
         End If
-        If CType(RichTextBox1.Text = "", Boolean) = False And CheckBox1.Checked = CType(True, Boolean) And Form4.RadioButton4.Checked = CType(True, Boolean) Then
+        If RichTextBox1.Text <> "" And CheckBox1.Checked = True And Form4.RadioButton4.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i36.tinypic.com/339um3b.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox1.Text & "[/CODE]")
-        ElseIf CType(RichTextBox1.Text = "", Boolean) = False And Form4.RadioButton4.Checked = CType(True, Boolean) Then
+        ElseIf RichTextBox1.Text <> "" And Form4.RadioButton4.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i36.tinypic.com/339um3b.png[/IMG]" & ControlChars.CrLf & RichTextBox1.Text & ControlChars.CrLf)
         End If
         ' The screenshot header is written once when any of the three URL boxes is filled.
-        If (CType(TextBox3.Text = "", Boolean) = False Or CType(TextBox4.Text = "", Boolean) = False Or CType(TextBox5.Text = "", Boolean) = False) And Form4.RadioButton1.Checked = True Then
+        If (TextBox3.Text <> "" Or TextBox4.Text <> "" Or TextBox5.Text <> "") And Form4.RadioButton1.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i19.tinypic.com/4ys0q3o.png[/IMG]" & ControlChars.CrLf)
         End If
-        If (CType(TextBox3.Text = "", Boolean) = False Or CType(TextBox4.Text = "", Boolean) = False Or CType(TextBox5.Text = "", Boolean) = False) And Form4.RadioButton2.Checked = True Then
+        If (TextBox3.Text <> "" Or TextBox4.Text <> "" Or TextBox5.Text <> "") And Form4.RadioButton2.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i26.tinypic.com/ne70rc.png[/IMG]" & ControlChars.CrLf)
         End If
-        If (CType(TextBox3.Text = "", Boolean) = False Or CType(TextBox4.Text = "", Boolean) = False Or CType(TextBox5.Text = "", Boolean) = False) And Form4.RadioButton3.Checked = True Then
+        If (TextBox3.Text <> "" Or TextBox4.Text <> "" Or TextBox5.Text <> "") And Form4.RadioButton3.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i50.tinypic.com/25in2w2.png[/IMG]" & ControlChars.CrLf)
         End If
-        If (CType(TextBox3.Text = "", Boolean) = False Or CType(TextBox4.Text = "", Boolean) = False Or CType(TextBox5.Text = "", Boolean) = False) And Form4.RadioButton4.Checked = True Then
+        If (TextBox3.Text <> "" Or TextBox4.Text <> "" Or TextBox5.Text <> "") And Form4.RadioButton4.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i33.tinypic.com/20ifa4m.png[/IMG]" & ControlChars.CrLf)
         End If
         ' Each filled screenshot box gets its own [IMG] line ending in a line break, in box order.
-        If CType(TextBox3.Text = "", Boolean) = False Then
+        If TextBox3.Text <> "" Then
             Form2.RichTextBox2.AppendText("[IMG]" & TextBox3.Text + "[/IMG]" + ControlChars.CrLf)
         End If
-        If CType(TextBox4.Text = "", Boolean) = False Then
+        If TextBox4.Text <> "" Then
             Form2.RichTextBox2.AppendText("[IMG]" & TextBox4.Text + "[/IMG]" + ControlChars.CrLf)
-        ElseIf CType(TextBox3.Text = "", Boolean) = True And CType(TextBox4.Text = "", Boolean) = False Then
+        ElseIf TextBox3.Text = "" And TextBox4.Text <> "" Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]" & TextBox4.Text + "[/IMG]")
         End If
 
-        If CType(TextBox5.Text = "", Boolean) = False Then
+        If TextBox5.Text <> "" Then
             Form2.RichTextBox2.AppendText("[IMG]" & TextBox5.Text + "[/IMG]" + ControlChars.CrLf)
-        ElseIf CType(TextBox4.Text = "", Boolean) = True And CType(TextBox5.Text = "", Boolean) = False Then
+        ElseIf TextBox4.Text = "" And TextBox5.Text <> "" Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]" & TextBox5.Text + "[/IMG]")
         End If
         ' Empty download links only trigger a warning, and this section is then skipped.
-        If CType(RichTextBox3.Text = "", Boolean) = True And Form4.RadioButton1.Checked = CType(True, Boolean) Then
+        If RichTextBox3.Text = "" And Form4.RadioButton1.Checked = True Then
             MessageBox.Show("Please provide Download Links!")
         ElseIf Form4.RadioButton1.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i26.tinypic.com/96cjee.jpg[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox3.Text & "[/CODE]")
         End If
-        If CType(RichTextBox3.Text = "", Boolean) = True And Form4.RadioButton2.Checked = CType(True, Boolean) Then
+        If RichTextBox3.Text = "" And Form4.RadioButton2.Checked = True Then
             MessageBox.Show("Please provide Download Links!")
         ElseIf Form4.RadioButton2.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i31.tinypic.com/o55ez6.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox3.Text & "[/CODE]")
         End If
-        If CType(RichTextBox3.Text = "", Boolean) = True And Form4.RadioButton3.Checked = CType(True, Boolean) Then
+        If RichTextBox3.Text = "" And Form4.RadioButton3.Checked = True Then
             MessageBox.Show("Please provide Download Links!")
         ElseIf Form4.RadioButton3.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i46.tinypic.com/dnhsmo.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox3.Text & "[/CODE]")
         End If
-        If CType(RichTextBox3.Text = "", Boolean) = True And Form4.RadioButton4.Checked = CType(True, Boolean) Then
+        If RichTextBox3.Text = "" And Form4.RadioButton4.Checked = True Then
             MessageBox.Show("Please provide Download Links!")
         ElseIf Form4.RadioButton4.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & "[IMG]http://i33.tinypic.com/23uvonn.png[/IMG]" & ControlChars.CrLf & "[CODE]" & RichTextBox3.Text & "[/CODE]")
         End If
         ' The password section depends only on CheckBox4 and the icon set. An empty TextBox6 still
         ' produces an empty [CODE][/CODE] block.
-        If CheckBox4.Checked = CType(True, Boolean) And Form4.RadioButton1.Checked = CType(True, Boolean) Then
+        If CheckBox4.Checked = True And Form4.RadioButton1.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i26.tinypic.com/2zjg9p1.png[/IMG]" & ControlChars.CrLf & "[CODE]" & TextBox6.Text & "[/CODE]")
         End If
-        If CheckBox4.Checked = CType(True, Boolean) And Form4.RadioButton2.Checked = CType(True, Boolean) Then
+        If CheckBox4.Checked = True And Form4.RadioButton2.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i32.tinypic.com/rbi5mt.png[/IMG]" & ControlChars.CrLf & "[CODE]" & TextBox6.Text & "[/CODE]")
         End If
-        If CheckBox4.Checked = CType(True, Boolean) And Form4.RadioButton3.Checked = CType(True, Boolean) Then
+        If CheckBox4.Checked = True And Form4.RadioButton3.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i47.tinypic.com/16ivdkw.png[/IMG]" & ControlChars.CrLf & "[CODE]" & TextBox6.Text & "[/CODE]")
         End If
-        If CheckBox4.Checked = CType(True, Boolean) And Form4.RadioButton4.Checked = CType(True, Boolean) Then
+        If CheckBox4.Checked = True And Form4.RadioButton4.Checked = True Then
             Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i35.tinypic.com/2cdidj4.png[/IMG]" & ControlChars.CrLf & "[CODE]" & TextBox6.Text & "[/CODE]")
         End If
-        If ComboBox2.Text = "Select Color..." AndAlso CType(ComboBox1.Text = "Default", Boolean) = False Then
+        If ComboBox2.Text = "Select Color..." AndAlso ComboBox1.Text <> "Default" Then
             MessageBox.Show("You didn't select any color, default color has been selected.")
         End If
         If ComboBox2.Text = "Select Color..." Then
             ComboBox2.Text = "Default"
         End If
-        If CType(ComboBox2.Text = "", Boolean) = True Then
+        If ComboBox2.Text = "" Then
             ComboBox2.Text = "Default"
         End If
-        If NumericUpDown2.Text <= 0 And NumericUpDown2.TextAlign > 7 AndAlso (CType(NumericUpDown2.Text = "7", Boolean) = False And CType(NumericUpDown2.TextAlign, Double) <> "1") Then
+        If NumericUpDown2.Text <= 0 And NumericUpDown2.TextAlign > 7 AndAlso (NumericUpDown2.Text <> "7" And NumericUpDown2.TextAlign <> HorizontalAlignment.Right) Then
             MessageBox.Show("Size range hast to be min. 1 and max. 7!")
         End If
-            ' The four branches cover bold or not with a colour or "Default". CType(False,
-            ' CheckState) is 0, which is CheckState.Unchecked. Three line breaks separate the
-            ' comments from the previous section.
-            If CheckBox3.Checked = CType(True, Boolean) And CType(RichTextBox4.Text = "", Boolean) = False And CType(ComboBox2.Text = "Default", Boolean) = True Then
+            ' The four branches cover bold or not with a colour or "Default". Three line breaks
+            ' separate the comments from the previous section.
+            If CheckBox3.Checked = True And RichTextBox4.Text <> "" And ComboBox2.Text = "Default" Then
                 Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & ControlChars.CrLf & "[SIZE=" & NumericUpDown2.Text & "][B]" & RichTextBox4.Text + "[/SIZE][/B]")
             End If
-            If CheckBox3.Checked = CType(True, Boolean) And CType(RichTextBox4.Text = "", Boolean) = False And CType(ComboBox2.Text = "Default", Boolean) = False Then
+            If CheckBox3.Checked = True And RichTextBox4.Text <> "" And ComboBox2.Text <> "Default" Then
                 Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & ControlChars.CrLf & "[COLOR=" & ComboBox2.Text & "][SIZE=" & NumericUpDown2.Text & "][B]" & RichTextBox4.Text + "[/COLOR][/SIZE][/B]")
             End If
-            If CheckBox3.CheckState = CType(False, CheckState) And CType(RichTextBox4.Text = "", Boolean) = False And CType(ComboBox2.Text = "Default", Boolean) = False Then
+            If CheckBox3.CheckState = CheckState.Unchecked And RichTextBox4.Text <> "" And ComboBox2.Text <> "Default" Then
                 Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & ControlChars.CrLf & "[COLOR=" & ComboBox2.Text & "][SIZE=" & NumericUpDown2.Text & "]" & RichTextBox4.Text + "[/SIZE][/COLOR]")
             End If
-            If CheckBox3.CheckState = CType(False, CheckState) And CType(RichTextBox4.Text = "", Boolean) = False And CType(ComboBox2.Text = "Default", Boolean) = True Then
+            If CheckBox3.CheckState = CheckState.Unchecked And RichTextBox4.Text <> "" And ComboBox2.Text = "Default" Then
                 Form2.RichTextBox2.AppendText(ControlChars.CrLf & ControlChars.CrLf & ControlChars.CrLf & "[SIZE=" & NumericUpDown2.Text & "]" & RichTextBox4.Text + "[/SIZE]")
             End If
 
