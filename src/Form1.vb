@@ -29,10 +29,10 @@ Public Class Form1
         ' The designer leaves these controls at the NumericUpDown defaults of 0 to 100. The 1 to 7
         ' range takes effect only from here on, so on the first click the checks above are the
         ' only guard.
-        NumericUpDown1.Minimum = "1"
-        NumericUpDown1.Maximum = "7"
-        NumericUpDown2.Minimum = "1"
-        NumericUpDown2.Maximum = "7"
+        NumericUpDown1.Minimum = 1
+        NumericUpDown1.Maximum = 7
+        NumericUpDown2.Minimum = 1
+        NumericUpDown2.Maximum = 7
         ' "Select Color..." is the placeholder text set in the designer. A placeholder or empty
         ' colour becomes "Default", and "Default" means no [COLOR] tag is written.
         If ComboBox1.Text = "Select Color..." Then
