@@ -1,5 +1,3 @@
-Imports CrLf = Microsoft.VisualBasic.ControlChars
-
 ''' <summary>
 ''' The jobs of the main window, run through the program's own default instances (My.Forms), as
 ''' Form1 reaches Form2, Form4, AboutBox1 and Dialog1 itself. Each test starts from fresh forms.
@@ -19,7 +17,7 @@ Public Class Form1Tests
     ''' <summary>Clicks Generate and gives the post that Form2 shows, with its lines joined by CrLf.</summary>
     Private Function Generate() As String
         Forms.Form1.Button1.PerformClick()
-        Return Forms.Form2.RichTextBox2.Text.Replace(CrLf.CrLf, CrLf.Lf).Replace(CrLf.Lf, CrLf.CrLf)
+        Return Forms.Form2.RichTextBox2.Text.Replace(ControlChars.CrLf, ControlChars.Lf).Replace(ControlChars.Lf, ControlChars.CrLf)
     End Function
 
     <Fact>
@@ -52,13 +50,13 @@ Public Class Form1Tests
             .RichTextBox4.Text = "Thanks" : .ComboBox2.Text = "Blue" : .NumericUpDown2.Value = 3 : .CheckBox3.Checked = True
         End With
         Forms.Form4.RadioButton1.Checked = True
-        Assert.Equal("[COLOR=Red][SIZE=5][B]My Post[/SIZE][/B][/COLOR]" & CrLf.CrLf &
-                     "[IMG]http://cover.example/c.png[/IMG]" & CrLf.CrLf & CrLf.CrLf &
-                     "[IMG]http://i29.tinypic.com/x3imgi.png[/IMG]" & CrLf.CrLf & "[CODE]Info[/CODE]" & CrLf.CrLf &
-                     "[IMG]http://i19.tinypic.com/4ys0q3o.png[/IMG]" & CrLf.CrLf &
-                     "[IMG]s1[/IMG]" & CrLf.CrLf & "[IMG]s2[/IMG]" & CrLf.CrLf & CrLf.CrLf &
-                     "[IMG]http://i26.tinypic.com/96cjee.jpg[/IMG]" & CrLf.CrLf & "[CODE]links[/CODE]" & CrLf.CrLf & CrLf.CrLf &
-                     "[IMG]http://i26.tinypic.com/2zjg9p1.png[/IMG]" & CrLf.CrLf & "[CODE]pw[/CODE]" & CrLf.CrLf & CrLf.CrLf & CrLf.CrLf &
+        Assert.Equal("[COLOR=Red][SIZE=5][B]My Post[/SIZE][/B][/COLOR]" & ControlChars.CrLf &
+                     "[IMG]http://cover.example/c.png[/IMG]" & ControlChars.CrLf & ControlChars.CrLf &
+                     "[IMG]http://i29.tinypic.com/x3imgi.png[/IMG]" & ControlChars.CrLf & "[CODE]Info[/CODE]" & ControlChars.CrLf &
+                     "[IMG]http://i19.tinypic.com/4ys0q3o.png[/IMG]" & ControlChars.CrLf &
+                     "[IMG]s1[/IMG]" & ControlChars.CrLf & "[IMG]s2[/IMG]" & ControlChars.CrLf & ControlChars.CrLf &
+                     "[IMG]http://i26.tinypic.com/96cjee.jpg[/IMG]" & ControlChars.CrLf & "[CODE]links[/CODE]" & ControlChars.CrLf & ControlChars.CrLf &
+                     "[IMG]http://i26.tinypic.com/2zjg9p1.png[/IMG]" & ControlChars.CrLf & "[CODE]pw[/CODE]" & ControlChars.CrLf & ControlChars.CrLf & ControlChars.CrLf &
                      "[COLOR=Blue][SIZE=3][B]Thanks[/COLOR][/SIZE][/B]", Generate())
         Assert.True(Forms.Form2.Visible)
         Assert.True(Forms.Form2.Label1.Visible)
@@ -69,7 +67,7 @@ Public Class Form1Tests
     Public Sub GenerateRulesForColoursCommentsAndTheEmptyForm()
         With Forms.Form1
             .ComboBox1.Text = "Default" : .ComboBox2.Text = "Default" : .CheckBox2.Checked = False
-            Dim comment As String = CrLf.CrLf & CrLf.CrLf & CrLf.CrLf
+            Dim comment As String = ControlChars.CrLf & ControlChars.CrLf & ControlChars.CrLf
             ' A title size out of 1 to 7 warns (the timer closes the message box) and goes back to 2;
             ' the comment size stays.
             .TextBox1.Text = "T" : .NumericUpDown1.Value = 9 : .RichTextBox4.Text = "c" : .NumericUpDown2.Value = 3
@@ -111,10 +109,10 @@ Public Class Form1Tests
         iconSet.RadioButton3.Checked = True
         iconSet.Button1.PerformClick()
         Assert.False(iconSet.Visible)
-        Assert.Equal(CrLf.CrLf & CrLf.CrLf & "[IMG]http://i47.tinypic.com/rbjt5g.png[/IMG]" & CrLf.CrLf & "i" & CrLf.CrLf & CrLf.CrLf &
-                     "[IMG]http://i50.tinypic.com/25in2w2.png[/IMG]" & CrLf.CrLf & "[IMG]s[/IMG]" & CrLf.CrLf & CrLf.CrLf &
-                     "[IMG]http://i46.tinypic.com/dnhsmo.png[/IMG]" & CrLf.CrLf & "[CODE]l[/CODE]" & CrLf.CrLf & CrLf.CrLf &
-                     "[IMG]http://i47.tinypic.com/16ivdkw.png[/IMG]" & CrLf.CrLf & "[CODE][/CODE]", Generate())
+        Assert.Equal(ControlChars.CrLf & ControlChars.CrLf & "[IMG]http://i47.tinypic.com/rbjt5g.png[/IMG]" & ControlChars.CrLf & "i" & ControlChars.CrLf & ControlChars.CrLf &
+                     "[IMG]http://i50.tinypic.com/25in2w2.png[/IMG]" & ControlChars.CrLf & "[IMG]s[/IMG]" & ControlChars.CrLf & ControlChars.CrLf &
+                     "[IMG]http://i46.tinypic.com/dnhsmo.png[/IMG]" & ControlChars.CrLf & "[CODE]l[/CODE]" & ControlChars.CrLf & ControlChars.CrLf &
+                     "[IMG]http://i47.tinypic.com/16ivdkw.png[/IMG]" & ControlChars.CrLf & "[CODE][/CODE]", Generate())
         Assert.Same(iconSet, Forms.Form4)
     End Sub
 
@@ -124,7 +122,7 @@ Public Class Form1Tests
             .ComboBox1.Text = "Default" : .ComboBox2.Text = "Default" : .CheckBox2.Checked = False
             .RichTextBox1.Text = "i" : .TextBox3.Text = "s" : .RichTextBox3.Text = "l" : .CheckBox4.Checked = True
         End With
-        Assert.Equal("[IMG]s[/IMG]" & CrLf.CrLf, Generate())
+        Assert.Equal("[IMG]s[/IMG]" & ControlChars.CrLf, Generate())
     End Sub
 
     <Fact>
